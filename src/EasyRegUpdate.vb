@@ -8,7 +8,7 @@ Public Class EasyRegUpdate
 
         Dim LatestVersion As String
         Try
-            LatestVersion = EasyRegShared.GetFromWeb("https://update.lorveno.com/EasyReg.php").Trim
+            LatestVersion = EasyRegShared.GetFromWeb(System.Configuration.ConfigurationManager.AppSettings("UpdateURL")).Trim
             If (LatestVersion = "ERROR") Then
                 Message.Text = "Unable to connect to the Internet to check for the latest version."
             ElseIf (LatestVersion = Application.ProductVersion.Trim) Then
