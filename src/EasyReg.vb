@@ -103,6 +103,7 @@ Public Class EasyReg
                 Next
             Catch ex As System.Exception
             End Try
+            rkHive.Close()
         End If
     End Sub
 
@@ -197,7 +198,7 @@ Public Class EasyReg
                         rkChild.ImageIndex = 3
                 End Select
                 If rkChild.SubItems(1).Text = "Unknown" Then
-                    Dim rkValue As String = DirectCast(rkHive.GetValue(Child), String)
+                    Dim rkValue As String = BytesToHexString(rkHive.GetValue(Child))
                     rkChild.SubItems.Add(rkValue)
                 ElseIf rkChild.SubItems(1).Text = "Binary" Then
                     Dim rkValue As String = BytesToHexString(rkHive.GetValue(Child))
@@ -217,6 +218,7 @@ Public Class EasyReg
 
             lvKey.Sorting = SortOrder.Ascending
             lvKey.Sort()
+            rkHive.Close()
 
         End If
         Cursor = Cursors.Default
