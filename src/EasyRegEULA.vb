@@ -1,6 +1,6 @@
 Public Class EasyRegEULA
 
-    Private Sub EasyADEULA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub EasyRegEULA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         EULA.Text = My.Resources.eula
     End Sub
 
