@@ -151,68 +151,68 @@ Public Class EasyReg
             Dim Children() As String = rkHive.GetValueNames
 
             For Each Child As String In Children
-                Dim rkChild As New ListViewItem()
-                rkChild.Text = Child
+                Dim lviChild As New ListViewItem()
+                lviChild.Text = Child
                 Select Case rkHive.GetValueKind(Child)
                     Case Microsoft.Win32.RegistryValueKind.None
-                        rkChild.SubItems.Add("None")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("None")
+                        lviChild.ImageIndex = 3
                     Case Microsoft.Win32.RegistryValueKind.Unknown
-                        rkChild.SubItems.Add("Unknown")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("Unknown")
+                        lviChild.ImageIndex = 3
                     Case Microsoft.Win32.RegistryValueKind.String
-                        rkChild.SubItems.Add("String")
-                        rkChild.ImageIndex = 4
+                        lviChild.SubItems.Add("String")
+                        lviChild.ImageIndex = 4
                     Case Microsoft.Win32.RegistryValueKind.ExpandString
-                        rkChild.SubItems.Add("ExpandString")
-                        rkChild.ImageIndex = 4
+                        lviChild.SubItems.Add("ExpandString")
+                        lviChild.ImageIndex = 4
                     Case Microsoft.Win32.RegistryValueKind.Binary
-                        rkChild.SubItems.Add("Binary")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("Binary")
+                        lviChild.ImageIndex = 3
                     Case Microsoft.Win32.RegistryValueKind.DWord
-                        rkChild.SubItems.Add("DWord")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("DWord")
+                        lviChild.ImageIndex = 3
                     Case 5
-                        rkChild.SubItems.Add("DWord")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("DWord")
+                        lviChild.ImageIndex = 3
                     Case 6
-                        rkChild.SubItems.Add("Link")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("Link")
+                        lviChild.ImageIndex = 3
                     Case Microsoft.Win32.RegistryValueKind.MultiString
-                        rkChild.SubItems.Add("MultiString")
-                        rkChild.ImageIndex = 4
+                        lviChild.SubItems.Add("MultiString")
+                        lviChild.ImageIndex = 4
                     Case 8
-                        rkChild.SubItems.Add("Resource List")
-                        rkChild.ImageIndex = 4
+                        lviChild.SubItems.Add("Resource List")
+                        lviChild.ImageIndex = 4
                     Case 9
-                        rkChild.SubItems.Add("Full Resource Descriptor")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("Full Resource Descriptor")
+                        lviChild.ImageIndex = 3
                     Case 10
-                        rkChild.SubItems.Add("Resource Requirements List")
-                        rkChild.ImageIndex = 4
+                        lviChild.SubItems.Add("Resource Requirements List")
+                        lviChild.ImageIndex = 4
                     Case Microsoft.Win32.RegistryValueKind.QWord
-                        rkChild.SubItems.Add("QWord")
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add("QWord")
+                        lviChild.ImageIndex = 3
                     Case Else
-                        rkChild.SubItems.Add(CType(rkHive.GetValueKind(Child), String))
-                        rkChild.ImageIndex = 3
+                        lviChild.SubItems.Add(CType(rkHive.GetValueKind(Child), String))
+                        lviChild.ImageIndex = 3
                 End Select
-                If rkChild.SubItems(1).Text = "Unknown" Then
-                    Dim rkValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    rkChild.SubItems.Add(rkValue)
-                ElseIf rkChild.SubItems(1).Text = "Binary" Then
-                    Dim rkValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    rkChild.SubItems.Add(rkValue)
-                ElseIf rkChild.SubItems(1).Text = "MultiString" Then
-                    Dim rkValue() As String = rkHive.GetValue(Child)
-                    rkChild.SubItems.Add(String.Join(vbCr, rkValue))
-                ElseIf rkChild.SubItems(1).Text = "Full Resource Descriptor" Then
-                    Dim rkValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    rkChild.SubItems.Add(rkValue)
+                If lviChild.SubItems(1).Text = "Unknown" Then
+                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
+                    lviChild.SubItems.Add(strValue)
+                ElseIf lviChild.SubItems(1).Text = "Binary" Then
+                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
+                    lviChild.SubItems.Add(strValue)
+                ElseIf lviChild.SubItems(1).Text = "MultiString" Then
+                    Dim strValue() As String = rkHive.GetValue(Child)
+                    lviChild.SubItems.Add(String.Join(vbCr, strValue))
+                ElseIf lviChild.SubItems(1).Text = "Full Resource Descriptor" Then
+                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
+                    lviChild.SubItems.Add(strValue)
                 Else
-                    rkChild.SubItems.Add(rkHive.GetValue(Child))
+                    lviChild.SubItems.Add(rkHive.GetValue(Child))
                 End If
-                lvKey.Items.Add(rkChild)
+                lvKey.Items.Add(lviChild)
             Next
 
 
@@ -246,8 +246,8 @@ Public Class EasyReg
 
     Private Sub lvKey_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lvKey.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.A Then
-            For Each rkItem As ListViewItem In lvKey.Items
-                rkItem.Selected = True
+            For Each lviItem As ListViewItem In lvKey.Items
+                lviItem.Selected = True
             Next
         End If
     End Sub
@@ -258,9 +258,9 @@ Public Class EasyReg
         If lvKey.Focused Then
             Dim ListContents As String = ""
             If lvKey.SelectedItems.Count >= 1 Then
-                For Each rkLVItem As ListViewItem In lvKey.Items
-                    If rkLVItem.Selected Then
-                        ListContents &= ConvertListToString(rkLVItem)
+                For Each lviItem As ListViewItem In lvKey.Items
+                    If lviItem.Selected Then
+                        ListContents &= ConvertListToString(lviItem)
                     End If
                 Next
                 Clipboard.SetText(ListContents)
