@@ -198,17 +198,14 @@ Public Class EasyReg
                         lviChild.ImageIndex = 3
                 End Select
                 If lviChild.SubItems(1).Text = "Unknown" Then
-                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    lviChild.SubItems.Add(strValue)
+                    lviChild.SubItems.Add(BytesToHexString(rkHive.GetValue(Child)))
                 ElseIf lviChild.SubItems(1).Text = "Binary" Then
-                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    lviChild.SubItems.Add(strValue)
+                    lviChild.SubItems.Add(BytesToHexString(rkHive.GetValue(Child)))
                 ElseIf lviChild.SubItems(1).Text = "MultiString" Then
                     Dim strValue() As String = rkHive.GetValue(Child)
                     lviChild.SubItems.Add(String.Join(vbCr, strValue))
                 ElseIf lviChild.SubItems(1).Text = "Full Resource Descriptor" Then
-                    Dim strValue As String = BytesToHexString(rkHive.GetValue(Child))
-                    lviChild.SubItems.Add(strValue)
+                    lviChild.SubItems.Add(BytesToHexString(rkHive.GetValue(Child)))
                 Else
                     lviChild.SubItems.Add(rkHive.GetValue(Child))
                 End If
@@ -269,7 +266,6 @@ Public Class EasyReg
     End Sub
 
     Private Function ConvertListToString(ByVal lviData As ListViewItem) As String
-        Dim ListContents As String
         Dim strName As String = lviData.Text
         Dim strType As String = lviData.SubItems(1).Text
         Dim strValue As String = lviData.SubItems(2).Text
@@ -279,8 +275,7 @@ Public Class EasyReg
         If strValue.Contains(Chr(0)) Then
             strValue = strValue.Substring(0, strValue.IndexOf(Chr(0))).Trim
         End If
-        ListContents = strName & vbTab & strType & vbTab & strValue & vbCrLf
-        Return ListContents
+        Return strName & vbTab & strType & vbTab & strValue & vbCrLf
     End Function
 
     Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem1.Click
