@@ -6,7 +6,7 @@ Public Class EasyReg
             Dim rkEasyReg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(EasyRegShared.strRegKey)
             EasyRegShared.strEmail = rkEasyReg.GetValue("email")
             EasyRegShared.strLicense = rkEasyReg.GetValue("license")
-            EasyRegShared.strEULA = rkEasyReg.GetValue("EULA", False)
+            EasyRegShared.blnEULA = rkEasyReg.GetValue("EULA", False)
             rkEasyReg.Close()
             rkEasyReg.Dispose()
         Catch ex As Exception
@@ -39,7 +39,7 @@ Public Class EasyReg
             If EasyRegLicense.ShowDialog() = Windows.Forms.DialogResult.Cancel Then End
         End If
         If EasyRegShared.CheckInternet Then EasyRegShared.GetFromWeb(EasyRegShared.strLicenseURL & "logit.php?email=" & EasyRegShared.strEmail & "&action=AppStartup")
-        If EasyRegShared.strEULA = False Then
+        If EasyRegShared.blnEULA = False Then
             Dim result = EasyRegEULA.ShowDialog(Me)
             If result = DialogResult.Cancel Then
                 Dispose()

@@ -2,7 +2,7 @@ Module EasyRegShared
     Public strRegKey As String = "Software\LorveNo\EasyReg"
     Public strEmail As String
     Public strLicense As String
-    Public strEULA As Boolean
+    Public blnEULA As Boolean
     Public strLicenseURL As String = System.Configuration.ConfigurationManager.AppSettings("LicenseURL")
 
     Public Function CalcLicense(ByVal email As String) As String
